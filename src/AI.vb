@@ -93,6 +93,13 @@ Public Class PSTabControl
 #End Region
 
 #Region " Constructor "
+
+    Sub New()
+        ' UserPaint hands all drawing to OnPaint; the tab strip is drawn into a bitmap first.
+        SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
+        DoubleBuffered = True
+    End Sub
+
 #End Region
 
 #Region " Draw Control "

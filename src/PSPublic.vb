@@ -23,6 +23,8 @@ Public Module PSPublic
     End Function
     Public Sub ShowNotification(Config As Object)
         Dim frm As New FrmNotification
+        frm.lblMensagem.Text = Config.ToString
+        frm.Show()
     End Sub
     Public SettingProxy As String
     Public PsCAN_Scans As New List(Of PSListViewItem)
