@@ -58,7 +58,7 @@ Public Class FrmProxy
             WC.Proxy = Nothing
             WC.Encoding = Encoding.UTF8
             AddHandler WC.DownloadStringCompleted, AddressOf CONCLUIDO 'Ao download finalizar
-            WC.DownloadStringTaskAsync("https://free-proxy-list.net") 'Download é feito sob um thread separado(async)
+            WC.DownloadStringTaskAsync(ConfigurationManager.AppSettings("ListaProxy")) 'Download é feito sob um thread separado(async)
         End Using
     End Sub
 
@@ -108,12 +108,18 @@ Public Class FrmProxy
     Private Sub FrmProxy_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If CKSemProxy.Checked = True Then
             PSPublic.SettingProxy = "Sem Proxy"
+            WebRequest.DefaultWebProxy = Nothing
         ElseIf CKDeteccaoAutomatica.Checked = True Then
             PSPublic.SettingProxy = "Detecção Automática"
+            WebRequest.DefaultWebProxy = WebRequest.GetSystemWebProxy
         ElseIf CKManual.Checked = True Then
             ' The field order must match the indexes read in the constructor. Boolean.ToString
             ' gives "True" or "False", which the constructor compares against.
             PSPublic.SettingProxy = "Manual," & CBTipodeProxy.Text & "," & txtServidor.Text & "," & txtPorta.Text & "," & CKRequerSenha.Checked.ToString & "," & txtUsuario.Text & "," & txtSenha.Text
+            ' The setting is the default proxy of the program's other requests.
+            Dim Proxy As New WebProxy(txtServidor.Text, CInt(txtPorta.Text))
+            If CKRequerSenha.Checked Then Proxy.Credentials = New NetworkCredential(txtUsuario.Text, txtSenha.Text)
+            WebRequest.DefaultWebProxy = Proxy
         End If
     End Sub
 End Class
