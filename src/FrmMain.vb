@@ -58,8 +58,8 @@ Public Class FrmMain
     End Sub
 
     Private Sub btnScanners_Click(sender As Object, e As EventArgs) Handles btnScanners.Click
-        Dim frm As New FrmScanners
-        frm.Show()
+        ' The default instance: a second history window would try to hold the same items.
+        FrmScanners.Show()
     End Sub
 
     Private Sub btnConfig_Click(sender As Object, e As EventArgs) Handles btnConfig.Click
