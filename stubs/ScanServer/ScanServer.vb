@@ -73,9 +73,10 @@ Module ScanServer
 
         Dim Pedidos As String = Contexto.Request.QueryString("engines")
         Dim Usados As String() = If(String.IsNullOrEmpty(Pedidos), Motores, Pedidos.Split(","c))
+        Dim Veredito As String = If(Conteudo.Contains(EICAR), "EICAR-Test-File", "Clean")
         Dim Scan As New JsScan
         For Each Motor As String In Usados
-            Scan.Result.Add(New JsInfo With {.Nome = Motor, .Detected = If(Conteudo.Contains(EICAR), "EICAR-Test-File", "Clean")})
+            Scan.Result.Add(New JsInfo With {.Nome = Motor, .Detected = Veredito})
         Next
         Dim Deteccoes As Integer = Scan.Result.Where(Function(I) I.Detected <> "Clean").Count()
         Dim Base As String = Contexto.Request.Url.GetLeftPart(UriPartial.Authority) & "/"
