@@ -6,7 +6,6 @@ Module Ajuda
 
     ' Pumps the message loop, as the program's own would, until the condition holds or 20 s pass.
     Sub Esperar(Condicao As Func(Of Boolean))
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim Limite As Date = Now.AddSeconds(20)
         While Not Condicao() AndAlso Now < Limite
             Application.DoEvents()
