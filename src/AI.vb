@@ -139,7 +139,7 @@ Public Class PSTabControl
             G.DrawString(TabPages(i).Text, Font, New SolidBrush(TabPages(i).ForeColor), New Rectangle(CInt(TabRect.X + ItemSize.Height / 2 - TextToSize(TabPages(i).Text).Width / 2), TabRect.Y + ItemSize.Width - TextToSize(TabPages(i).Text).Height - 8, 0, 0))
         Next
 
-        e.Graphics.DrawImage(B.Clone(), 0, 0)
+        e.Graphics.DrawImage(B, 0, 0)
         B.Dispose()
         G.Dispose()
         MyBase.OnPaint(e)
@@ -196,7 +196,7 @@ Public Class PSTopBAR
         G.FillRectangle(GradientBrush, GradientBrush.Rectangle)
 
         e.Graphics.DrawImage(B, 0, 0)
-        B.Dispose() : G.Dispose()
+        B.Dispose() : G.Dispose() : GradientBrush1.Dispose() : GradientBrush.Dispose()
         MyBase.OnPaint(e)
     End Sub
 

@@ -12,6 +12,7 @@ Public Class FrmCompartilhar
 
     Private Sub btnCopiarBBCode_Click(sender As Object, e As EventArgs) Handles btnCopiarBBCode.Click
         ' Before the download finishes the text is empty, and SetText rejects an empty string.
+        If txtBBCode.Text = "" Then Exit Sub
         Clipboard.SetText(txtBBCode.Text, TextDataFormat.Text)
     End Sub
 
@@ -120,11 +121,14 @@ Public Class FrmCompartilhar
 
         ' Resultado Concluido
         If Not e.Result Is Nothing Then
-            On Error Resume Next
-            ' Imagem Obtida com Sucesso.
-            PImage.Image = Image.FromStream(New IO.MemoryStream(e.Result))
-            PCarregandoImage.Visible = False
-            lblStatusImage.Text = "OK"
+            Try
+                ' Imagem Obtida com Sucesso.
+                PImage.Image = Image.FromStream(New IO.MemoryStream(e.Result))
+                PCarregandoImage.Visible = False
+                lblStatusImage.Text = "OK"
+            Catch ex As Exception
+                lblStatusImage.Text = "Error: " & ex.Message
+            End Try
         End If
 
     End Sub

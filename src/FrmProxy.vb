@@ -18,7 +18,7 @@ Public Class FrmProxy
 
         ' The setting is one comma-separated string written at form closing. Field 0 is the mode,
         ' and only "Manual" carries more fields: type, server, port, the login flag, user and
-        ' password.
+        ' password, the last two escaped so that a comma in them stays inside its field.
         Dim ProxySettings() As String = Split(PSPublic.SettingProxy, ",")
         Select Case ProxySettings(0)
             Case "Sem Proxy"
@@ -34,8 +34,8 @@ Public Class FrmProxy
                 If ProxySettings(4) = "True" Then
                     'Possui senha
                     CKRequerSenha.Checked = True
-                    txtUsuario.Text = ProxySettings(5)
-                    txtSenha.Text = ProxySettings(6)
+                    txtUsuario.Text = Uri.UnescapeDataString(ProxySettings(5))
+                    txtSenha.Text = Uri.UnescapeDataString(ProxySettings(6))
                 End If
         End Select
     End Sub
@@ -115,11 +115,16 @@ Public Class FrmProxy
         ElseIf CKManual.Checked = True Then
             ' The field order must match the indexes read in the constructor. Boolean.ToString
             ' gives "True" or "False", which the constructor compares against.
-            PSPublic.SettingProxy = "Manual," & CBTipodeProxy.Text & "," & txtServidor.Text & "," & txtPorta.Text & "," & CKRequerSenha.Checked.ToString & "," & txtUsuario.Text & "," & txtSenha.Text
-            ' The setting is the default proxy of the program's other requests.
-            Dim Proxy As New WebProxy(txtServidor.Text, CInt(txtPorta.Text))
-            If CKRequerSenha.Checked Then Proxy.Credentials = New NetworkCredential(txtUsuario.Text, txtSenha.Text)
-            WebRequest.DefaultWebProxy = Proxy
+            PSPublic.SettingProxy = "Manual," & CBTipodeProxy.Text & "," & txtServidor.Text & "," & txtPorta.Text & "," & CKRequerSenha.Checked.ToString & "," & Uri.EscapeDataString(txtUsuario.Text) & "," & Uri.EscapeDataString(txtSenha.Text)
+            ' The setting is the default proxy of the program's other requests. A server or port
+            ' that makes no address leaves the default proxy as it was, and says why.
+            Try
+                Dim Proxy As New WebProxy(txtServidor.Text, CInt(txtPorta.Text))
+                If CKRequerSenha.Checked Then Proxy.Credentials = New NetworkCredential(txtUsuario.Text, txtSenha.Text)
+                WebRequest.DefaultWebProxy = Proxy
+            Catch ex As Exception
+                PSPublic.ShowNotification(ex.Message)
+            End Try
         End If
     End Sub
 End Class

@@ -54,9 +54,10 @@ Public Module PSPublic
                     ReDim Preserve bytData(total + 1024 - 1)
                     Dim ReadCount As Integer = zs.Read(bytData, total, 1024)
                     total += ReadCount
-                    ' A short read ends the loop and trims to the bytes read; with nothing
-                    ' decompressed the result is an empty array.
-                    If ReadCount < 1024 Then
+                    ' A read may return fewer bytes before the end, so only a read of nothing ends
+                    ' the loop and trims to the bytes read; with nothing decompressed the result
+                    ' is an empty array.
+                    If ReadCount = 0 Then
                         ReDim Preserve bytData(total - 1)
                         Exit While
                     End If

@@ -67,16 +67,16 @@ Public Class ProxyTests
         frm.txtServidor.Text = "203.0.113.10"
         frm.txtPorta.Text = "8080"
         frm.CKRequerSenha.Checked = True
-        frm.txtUsuario.Text = "usuario"
-        frm.txtSenha.Text = "senha"
+        frm.txtUsuario.Text = "usu,ario"
+        frm.txtSenha.Text = "se,nha"
         frm = Fechar(frm)
-        Assert.Equal("Manual,HTTPS,203.0.113.10,8080,True,usuario,senha", PSPublic.SettingProxy)
+        Assert.Equal("Manual,HTTPS,203.0.113.10,8080,True,usu%2Cario,se%2Cnha", PSPublic.SettingProxy)
         Dim Proxy As WebProxy = Assert.IsType(Of WebProxy)(WebRequest.DefaultWebProxy)
         Assert.Equal(New Uri("http://203.0.113.10:8080/"), Proxy.Address)
         Dim Login As NetworkCredential = DirectCast(Proxy.Credentials, NetworkCredential)
-        Assert.Equal({"usuario", "senha"}, {Login.UserName, Login.Password})
+        Assert.Equal({"usu,ario", "se,nha"}, {Login.UserName, Login.Password})
         Assert.True(frm.CKManual.Checked And frm.CKRequerSenha.Checked)
-        Assert.Equal({"HTTPS", "203.0.113.10", "8080", "usuario", "senha"}, {frm.CBTipodeProxy.Text, frm.txtServidor.Text, frm.txtPorta.Text, frm.txtUsuario.Text, frm.txtSenha.Text})
+        Assert.Equal({"HTTPS", "203.0.113.10", "8080", "usu,ario", "se,nha"}, {frm.CBTipodeProxy.Text, frm.txtServidor.Text, frm.txtPorta.Text, frm.txtUsuario.Text, frm.txtSenha.Text})
 
         frm.CKDeteccaoAutomatica.Checked = True
         frm = Fechar(frm)
@@ -90,5 +90,11 @@ Public Class ProxyTests
         Assert.Equal("Sem Proxy", PSPublic.SettingProxy)
         Assert.Null(WebRequest.DefaultWebProxy)
         Assert.True(frm.CKSemProxy.Checked)
+
+        ' Manual with no server or port still closes; the default proxy stays as it was.
+        frm.CKManual.Checked = True
+        frm = Fechar(frm)
+        Assert.Null(WebRequest.DefaultWebProxy)
+        Assert.NotNull(Aberto(Of FrmNotification)())
     End Sub
 End Class

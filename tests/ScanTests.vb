@@ -72,6 +72,8 @@ Public Class ScanTests
     <Fact>
     Public Sub Compartilhar_BBCodeDoServicoCopiado()
         Dim frm As FrmCompartilhar = Compartilhar(Function(H) H.CTXForumBBCode)
+        ' Copy before the download completes, with the box still empty, does nothing.
+        frm.btnCopiarBBCode.PerformClick()
         Esperar(Function() frm.lblStatusBBCode.Text = "OK")
         Assert.Equal("limpo", frm.Nome)
         Assert.Contains(vbNewLine & "MD5: 5d41402abc4b2a76b9719d911017c592" & vbNewLine, frm.txtBBCode.Text)
