@@ -37,7 +37,6 @@ Public Module PSPublic
                 ' The GZip footer is written on Close, so the bytes are read only afterwards;
                 ' ToArray still works on a closed MemoryStream.
                 GZipStream.Close()
-                Buffer = New Byte(MemoryStream.ToArray().Length - 1) {}
                 Buffer = MemoryStream.ToArray()
             End Using
             MemoryStream.Close()
