@@ -12,9 +12,7 @@ Public Class FrmScanners
     End Sub
     Private Sub CTXInformacoes_Click(sender As Object, e As EventArgs) Handles CTXInformacoes.Click
         For Each lstv As ListViewItem In Me.LVArquivos.SelectedItems
-            ' The cast holds because this form only adds items taken from PsCAN_Scans.
-            Dim lv As PSListViewItem = DirectCast(lstv, PSListViewItem)
-            Dim frm As FrmScanInfo = New FrmScanInfo(lv.Index)
+            Dim frm As FrmScanInfo = New FrmScanInfo(lstv.Index)
             frm.Show()
         Next
     End Sub
