@@ -185,14 +185,14 @@ Public Class PSTopBAR
         Dim GradientBrush1 As New Drawing2D.LinearGradientBrush(Bounds1, _
                                              Color.FromArgb(40, 121, 255), _
                                              Color.FromArgb(1, 222, 127), _
-                                             90S)
+                                             90)
         G.FillRectangle(GradientBrush1, GradientBrush1.Rectangle)
 
         Dim Bounds As New Rectangle(0, Height - 15, Width, 15)
         Dim GradientBrush As New Drawing2D.LinearGradientBrush(Bounds, _
                                              Color.FromArgb(1, 222, 127), _
                                              Color.Transparent, _
-                                             90S)
+                                             90)
         G.FillRectangle(GradientBrush, GradientBrush.Rectangle)
 
         e.Graphics.DrawImage(B, 0, 0)
